@@ -60,9 +60,9 @@ Public Module PdfClass
             ' Here i + 1 is the position in _Pages, not the page number taken.
             _ExportPDF.Info.Title = String.Format("Page {0} of {1}", i + 1, _ImportPDF.Info.Title)
             _ExportPDF.Info.Creator = _ImportPDF.Info.Creator
-            ' Entries here are zero-based indexes with no -1 adjustment, unlike the array Merge
-            ' overload. A non-numeric entry makes CInt throw before anything is saved.
-            _ExportPDF.AddPage(_ImportPDF.Pages(CInt(_Pages(i).Trim)))
+            ' Entries here are one-based page numbers, as in the array Merge overload, so "1" takes
+            ' the first page. A non-numeric entry makes CInt throw before anything is saved.
+            _ExportPDF.AddPage(_ImportPDF.Pages(CInt(_Pages(i).Trim) - 1))
         Next
 
         _ImportPDF.Close()
