@@ -159,7 +159,6 @@ Namespace DevExpress.XtraEditors
             shown.Width = TextRenderer.MeasureText(shown.Text, Font).Width + 10
             AddHandler shown.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(button))
             Controls.Add(shown)
-            shown.SendToBack()
         End Sub
     End Class
 
