@@ -155,8 +155,8 @@ Namespace DevExpress.XtraEditors
             Dim shown As New Button With {
                 .Dock = DockStyle.Right,
                 .Text = If(button.Caption = "", "...", button.Caption),
+                .Width = If(button.Width > 0, button.Width, 20),
                 .Cursor = Cursors.Default}
-            shown.Width = TextRenderer.MeasureText(shown.Text, Font).Width + 10
             AddHandler shown.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(button))
             Controls.Add(shown)
         End Sub
@@ -216,11 +216,14 @@ Namespace DevExpress.XtraEditors.Controls
                        toolTip As String, tag As Object, superTip As SuperToolTip, enableImageTransparency As Boolean)
             Me.Kind = kind
             Me.Caption = caption
+            Me.Width = width
             Me.Image = image
         End Sub
 
         Public ReadOnly Property Kind As ButtonPredefines
         Public ReadOnly Property Caption As String
+        ''' <summary>The button's width; -1 lets the editor choose.</summary>
+        Public ReadOnly Property Width As Integer = -1
         Public ReadOnly Property Image As Image
         ''' <summary>The button's place in its collection.</summary>
         Public Property Index As Integer
