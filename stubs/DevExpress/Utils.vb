@@ -4,22 +4,15 @@ Namespace DevExpress.Utils
     Public Enum DefaultBoolean
         [True]
         [False]
-        [Default]
     End Enum
 
     Public Enum Locations
-        [Default]
         Left
         Top
-        Right
-        Bottom
     End Enum
 
     Public Enum HorzAlignment
-        [Default]
-        Near
         Center
-        Far
     End Enum
 
     Public Class AppearanceOptions
@@ -50,10 +43,7 @@ Namespace DevExpress.Utils
 
     Public Class KeyShortcut
         Public Sub New(key As Keys)
-            Me.Key = key
         End Sub
-
-        Public ReadOnly Property Key As Keys
     End Class
 
     Public Class ImageCollectionStreamer

@@ -47,12 +47,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Sub New(item As BarItem, beginGroup As Boolean)
-            Me.Item = item
-            Me.BeginGroup = beginGroup
         End Sub
-
-        Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property BeginGroup As Boolean
     End Class
 
     Public Class BarOptions

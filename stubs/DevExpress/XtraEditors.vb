@@ -7,14 +7,10 @@ Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
     Public Enum ImageLocation
-        [Default]
         MiddleCenter
     End Enum
 
     Public Enum LabelAutoSizeMode
-        [Default]
-        None
-        Horizontal
         Vertical
     End Enum
 
@@ -207,24 +203,19 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class EditorButton
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
             Caption = ""
         End Sub
 
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean,
                        imageLocation As ImageLocation, image As Image, shortcut As KeyShortcut, appearance As AppearanceObject,
                        toolTip As String, tag As Object, superTip As SuperToolTip, enableImageTransparency As Boolean)
-            Me.Kind = kind
             Me.Caption = caption
             Me.Width = width
-            Me.Image = image
         End Sub
 
-        Public ReadOnly Property Kind As ButtonPredefines
         Public ReadOnly Property Caption As String
         ''' <summary>The button's width; -1 lets the editor choose.</summary>
         Public ReadOnly Property Width As Integer = -1
-        Public ReadOnly Property Image As Image
         ''' <summary>The button's place in its collection.</summary>
         Public Property Index As Integer
     End Class
@@ -263,12 +254,10 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(description As String, value As Object, imageIndex As Integer)
             Me.Description = description
             Me.Value = value
-            Me.ImageIndex = imageIndex
         End Sub
 
         Public ReadOnly Property Description As String
         Public ReadOnly Property Value As Object
-        Public ReadOnly Property ImageIndex As Integer
     End Class
 End Namespace
 

@@ -53,14 +53,6 @@ Namespace DevExpress.XtraTreeList
 
     Public Class FocusedNodeChangedEventArgs
         Inherits EventArgs
-
-        Public Sub New(oldNode As TreeListNode, node As TreeListNode)
-            Me.OldNode = oldNode
-            Me.Node = node
-        End Sub
-
-        Public ReadOnly Property OldNode As TreeListNode
-        Public ReadOnly Property Node As TreeListNode
     End Class
 
     Public Delegate Sub FocusedNodeChangedEventHandler(sender As Object, e As FocusedNodeChangedEventArgs)
@@ -95,14 +87,13 @@ Namespace DevExpress.XtraTreeList
             End Get
             Set(value As TreeListNode)
                 If value Is _focusedNode Then Return
-                Dim oldNode = _focusedNode
                 _focusedNode = value
                 If value IsNot Nothing AndAlso value.Item IsNot Nothing AndAlso Not value.Item.Selected Then
                     _refreshing = True
                     value.Item.Selected = True
                     _refreshing = False
                 End If
-                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(oldNode, value))
+                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs())
             End Set
         End Property
 
