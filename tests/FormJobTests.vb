@@ -1,3 +1,4 @@
+Imports System.IO
 Imports BralaFen
 
 ''' <summary>The jobs, driven through frmMain as the program starts it.</summary>

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports BralaFen
 
 ''' <summary>The rules of PdfClass that the split, the merge and the password handling rest on.</summary>

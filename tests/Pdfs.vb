@@ -1,3 +1,4 @@
+Imports System.IO
 Imports PdfSharp.Pdf
 Imports PdfSharp.Pdf.IO
 

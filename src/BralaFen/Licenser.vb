@@ -1,3 +1,4 @@
+Imports System.IO
 Imports IntelliLock.Licensing
 
 Namespace BralaFen

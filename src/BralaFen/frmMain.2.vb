@@ -1,3 +1,4 @@
+Imports System.IO
 Imports DevExpress.XtraBars.Navigation
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraPdfViewer

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports DevExpress.XtraTreeList
 
 Namespace BralaFen
