@@ -2,6 +2,9 @@ Imports System.IO
 Imports PdfSharp.Pdf
 Imports PdfSharp.Pdf.IO
 
+' PdfClass.UnProtected writes one fixed temporary file, so tests must not run side by side.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Test PDFs whose page n is 100 + n points wide, so a page is known by its width, and a way to
 ''' answer the dialogs the program opens.
