@@ -25,7 +25,8 @@ Friend Module Pdfs
             Next
             If password <> "" Then
                 document.SecuritySettings.UserPassword = password
-                document.SecuritySettings.OwnerPassword = password
+                ' The owner password differs, as a user knows a protected file by the password that opens it.
+                document.SecuritySettings.OwnerPassword = password & "-owner"
             End If
             document.Save(file)
         End Using
