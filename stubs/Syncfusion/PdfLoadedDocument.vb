@@ -1,6 +1,6 @@
 ' Stand-in for Syncfusion's PdfLoadedDocument (not served here). It hands on to PDFsharp: the file
-' is opened with the given password, and Save writes a copy protected as Security then says
-' (with no passwords, not protected).
+' is opened with the given password, the open (user) one or the owner one, and Save writes a copy
+' holding its pages, protected as Security then says (with no passwords, not protected).
 Imports PdfSharp.Pdf.IO
 
 Namespace Syncfusion.Pdf.Security
@@ -16,19 +16,24 @@ Namespace Syncfusion.Pdf.Parsing
         Private ReadOnly _document As PdfSharp.Pdf.PdfDocument
 
         Public Sub New(file As String, password As String)
-            _document = PdfReader.Open(file, password, PdfDocumentOpenMode.Modify)
+            ' Import is the mode that PDFsharp opens with the open password as well as the owner one.
+            _document = PdfReader.Open(file, password, PdfDocumentOpenMode.Import)
         End Sub
 
         Public ReadOnly Property Security As New Syncfusion.Pdf.Security.PdfSecurity
 
         Public Sub Save(file As String)
-            If Security.UserPassword = "" AndAlso Security.OwnerPassword = "" Then
-                _document.SecurityHandler.SetEncryptionToNoneAndResetPasswords()
-            Else
-                _document.SecuritySettings.UserPassword = Security.UserPassword
-                _document.SecuritySettings.OwnerPassword = Security.OwnerPassword
-            End If
-            _document.Save(file)
+            Using copy As New PdfSharp.Pdf.PdfDocument
+                copy.Version = _document.Version
+                For Each page As PdfSharp.Pdf.PdfPage In _document.Pages
+                    copy.AddPage(page)
+                Next
+                If Security.UserPassword <> "" OrElse Security.OwnerPassword <> "" Then
+                    copy.SecuritySettings.UserPassword = Security.UserPassword
+                    copy.SecuritySettings.OwnerPassword = Security.OwnerPassword
+                End If
+                copy.Save(file)
+            End Using
         End Sub
 
         Public Sub Close(completely As Boolean)
