@@ -185,12 +185,17 @@ Public Module PdfClass
     End Function
 
     Public Function IsPasswordProtected(_Path As String) As Boolean
+        Dim _PasswordAsked As Boolean = False
         Try
-            Dim _ImportPDF As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(_Path, PdfDocumentOpenMode.Import)
+            Dim _ImportPDF As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(_Path, PdfDocumentOpenMode.Import,
+                Sub(args)
+                    _PasswordAsked = True
+                    args.Abort = True
+                End Sub)
             _ImportPDF.Close()
             Return False
         Catch ex As Exception
-            Return True
+            Return _PasswordAsked
         End Try
     End Function
 
