@@ -74,9 +74,7 @@ Partial Public Class frmMain
         End If
         Try
             If chkCustom.Checked Then
-                ' Reading Text(0) throws on an empty box; the Catch below swallows it, so nothing
-                ' is appended and no message appears.
-                If IsNumeric(txtRange.Text(0)) AndAlso txtRange.Text.Contains(Config.NgatPhay) Then
+                If txtRange.Text <> "" AndAlso IsNumeric(txtRange.Text(0)) AndAlso txtRange.Text.Contains(Config.NgatPhay) Then
                     txtRange.Text = txtRange.Text & pdfSplitView.CurrentPageNumber
                 Else
                     XtraMessageBox.Show(Config.speChuoiKySai)
