@@ -8,36 +8,36 @@ Namespace BralaFen
 Partial Public Class frmMain
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnPdfCurrentPageChanged(e As Object, i As PdfCurrentPageChangedEventArgs) Handles pdfSplitView.CurrentPageChanged
+    Private Sub OnPdfCurrentPageChanged(sender As Object, e As PdfCurrentPageChangedEventArgs) Handles pdfSplitView.CurrentPageChanged
         Try
             ' Shows position as "4/12" for page 4 of 12.
-            txtPageStatusSplit.Text = i.PageNumber & "/" & i.PageCount
+            txtPageStatusSplit.Text = e.PageNumber & "/" & e.PageCount
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub CloseDocumentOnClick(e As Object, i As EventArgs) Handles btnCloseSplitPdf.Click
+    Private Sub CloseDocumentOnClick(sender As Object, e As EventArgs) Handles btnCloseSplitPdf.Click
         Try
             pdfSplitView.CloseDocument()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub GoToFirstPageOnClick(e As Object, i As EventArgs) Handles btnFirstSplit.Click
+    Private Sub GoToFirstPageOnClick(sender As Object, e As EventArgs) Handles btnFirstSplit.Click
         Try
             pdfSplitView.CurrentPageNumber = 1
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub GoToPreviousPageOnClick(e As Object, i As EventArgs) Handles btnPrevSplit.Click
+    Private Sub GoToPreviousPageOnClick(sender As Object, e As EventArgs) Handles btnPrevSplit.Click
         Try
             pdfSplitView.CurrentPageNumber -= 1
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub GoToNextPageOnClick(e As Object, i As EventArgs) Handles btnNextSplit.Click
+    Private Sub GoToNextPageOnClick(sender As Object, e As EventArgs) Handles btnNextSplit.Click
         Try
             pdfSplitView.CurrentPageNumber += 1
         Catch ex As Exception
@@ -45,14 +45,14 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub GoToLastPageOnClick(e As Object, i As EventArgs) Handles btnLastSplit.Click
+    Private Sub GoToLastPageOnClick(sender As Object, e As EventArgs) Handles btnLastSplit.Click
         Try
             pdfSplitView.CurrentPageNumber = pdfSplitView.PageCount
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub SetRangeToCurrentPageOnClick(e As Object, i As EventArgs) Handles btnSplitFrom.Click
+    Private Sub SetRangeToCurrentPageOnClick(sender As Object, e As EventArgs) Handles btnSplitFrom.Click
         Try
             If chkCustom.Checked Then
                 ' Replaces any existing text, starting a new range; on page 3 the box becomes 3
@@ -66,7 +66,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub AppendCurrentPageToRangeOnClick(e As Object, i As EventArgs) Handles btnSplitTo.Click
+    Private Sub AppendCurrentPageToRangeOnClick(sender As Object, e As EventArgs) Handles btnSplitTo.Click
         ' When KiemTraTTHH returns True nothing is appended; it runs outside the Try, so its
         ' exceptions are not swallowed.
         If KiemTraTTHH() Then
@@ -87,21 +87,21 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ShowPreviewPageOnClick(e As Object, i As EventArgs) Handles btnGotoMerge.Click
+    Private Sub ShowPreviewPageOnClick(sender As Object, e As EventArgs) Handles btnGotoMerge.Click
         nfMain.SelectedPageIndex = 1
     End Sub
 
-    Private Sub ShowSplitPageOnClick(e As Object, i As EventArgs) Handles btnGotoSplitMode.Click
+    Private Sub ShowSplitPageOnClick(sender As Object, e As EventArgs) Handles btnGotoSplitMode.Click
         nfMain.SelectedPageIndex = 0
     End Sub
 
-    Private Sub ShowFocusedSplitFileOnFocusChanged(e As Object, i As EventArgs) Handles ucSplitList.FocusedFileChanged
+    Private Sub ShowFocusedSplitFileOnFocusChanged(sender As Object, e As EventArgs) Handles ucSplitList.FocusedFileChanged
         _selectedFilePath = ucSplitList.FocusedFile
         _PDF_Password = ""
-        ReloadSplitDocumentOnClick(e, i)
+        ReloadSplitDocumentOnClick(sender, e)
     End Sub
 
-    Private Sub ReloadSplitDocumentOnClick(e As Object, i As EventArgs) Handles btnReloadSplit.Click
+    Private Sub ReloadSplitDocumentOnClick(sender As Object, e As EventArgs) Handles btnReloadSplit.Click
         If String.IsNullOrEmpty(_selectedFilePath) Then
             Return
         End If
@@ -119,23 +119,23 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub AddRangeOnButtonClick(e As Object, i As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRange.ButtonClick
-        If i.Button.Index = 0 AndAlso txtRange.Text <> "" Then
+    Private Sub AddRangeOnButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRange.ButtonClick
+        If e.Button.Index = 0 AndAlso txtRange.Text <> "" Then
             lstPagesSplit.Items.Add(txtRange.Text)
         End If
     End Sub
 
-    Private Sub RemoveRangeOnClick(e As Object, i As EventArgs) Handles btnRemoveRange.Click
+    Private Sub RemoveRangeOnClick(sender As Object, e As EventArgs) Handles btnRemoveRange.Click
         If lstPagesSplit.SelectedIndex >= 0 Then
             lstPagesSplit.Items.RemoveAt(lstPagesSplit.SelectedIndex)
         End If
     End Sub
 
-    Private Sub ClearRangesOnClick(e As Object, i As EventArgs) Handles btnClearRanges.Click
+    Private Sub ClearRangesOnClick(sender As Object, e As EventArgs) Handles btnClearRanges.Click
         lstPagesSplit.Items.Clear()
     End Sub
 
-    Private Sub ChooseSaveFolderOnButtonClick(e As Object, i As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtPath.ButtonClick
+    Private Sub ChooseSaveFolderOnButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtPath.ButtonClick
         Using dialog As New FolderBrowserDialog
             If dialog.ShowDialog(Me) = DialogResult.OK Then
                 txtPath.Text = dialog.SelectedPath
@@ -143,7 +143,7 @@ Partial Public Class frmMain
         End Using
     End Sub
 
-    Private Sub SplitOnClick(e As Object, i As EventArgs) Handles btnSplit.Click
+    Private Sub SplitOnClick(sender As Object, e As EventArgs) Handles btnSplit.Click
         If Not (chkEveyPage.Checked OrElse chkNoFiles.Checked OrElse chkCustom.Checked) Then
             XtraMessageBox.Show("Choose a split mode first.")
             Return
@@ -179,7 +179,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub MergeOnClick(e As Object, i As EventArgs) Handles btnMerge.Click
+    Private Sub MergeOnClick(sender As Object, e As EventArgs) Handles btnMerge.Click
         If Not (chkSimpleMerge.Checked OrElse chkCustomMerge.Checked) Then
             XtraMessageBox.Show("Choose a merge mode first.")
             Return
