@@ -87,7 +87,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ShowPreviewPageOnClick(sender As Object, e As EventArgs) Handles btnGotoMerge.Click
+    Private Sub ShowMergePageOnClick(sender As Object, e As EventArgs) Handles btnGotoMerge.Click
         nfMain.SelectedPageIndex = 1
     End Sub
 
