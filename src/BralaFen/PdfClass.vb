@@ -21,7 +21,6 @@ Public Module PdfClass
 
         ' Import mode is what lets PDFsharp copy these pages into another document.
         Dim _ImportPDF As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(_Base, PdfDocumentOpenMode.Import)
-        Dim _NameBase = Path.GetFileNameWithoutExtension(_Base)
         Dim _ExportPDF As New PdfDocument
 
         ' _FromPage and _ToPage are zero-based indexes, and the upper bound is clamped to the last
@@ -52,7 +51,6 @@ Public Module PdfClass
         End If
 
         Dim _ImportPDF As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(_Base, PdfDocumentOpenMode.Import)
-        Dim _NameBase = Path.GetFileNameWithoutExtension(_Base)
         Dim _ExportPDF As New PdfDocument
 
         For i As Integer = 0 To _Pages.Length - 1
@@ -83,7 +81,6 @@ Public Module PdfClass
         End If
 
         Dim _ImportPDF As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(_Base, PdfDocumentOpenMode.Import)
-        Dim _NameBase = Path.GetFileNameWithoutExtension(_Base)
 
         Dim _UpdatePDF As PdfSharp.Pdf.PdfDocument
         ' An existing target is opened for modification and saved over itself. Otherwise a new
@@ -118,7 +115,6 @@ Public Module PdfClass
         End If
 
         Dim _ImportPDF As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(_Base, PdfDocumentOpenMode.Import)
-        Dim _NameBase = Path.GetFileNameWithoutExtension(_Base)
 
         Dim _UpdatePDF As PdfSharp.Pdf.PdfDocument
         If FileIO.FileSystem.FileExists(_To) Then
