@@ -1,6 +1,5 @@
 Imports PdfSharp.Pdf
 Imports PdfSharp.Pdf.IO
-Imports System.IO
 
 Namespace BralaFen
 Public Module PdfClass
