@@ -1,8 +1,8 @@
 Imports System.IO
 Imports BralaFen
 
-''' <summary>The jobs, driven through frmMain as the program starts it.</summary>
-Public Class FormJobTests
+''' <summary>What a user does in frmMain, driven as the program starts it.</summary>
+Public Class frmMainTests
 
     Private Shared Function OpenForm() As frmMain
         Dim form As New frmMain
